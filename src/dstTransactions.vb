@@ -1,0 +1,3 @@
+Partial Class dstTransactions
+
+End Class
