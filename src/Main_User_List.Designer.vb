@@ -264,7 +264,7 @@ Partial Class Main_User_List
         UltraGridBand1.Override.RowAppearance = Appearance6
         UltraGridBand1.Override.SelectedRowAppearance = Appearance7
         UltraGridBand1.Override.SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
-        Me.UltraGrid_User_List.DisplayLayout.Rows.ExpandAll = True
+        Me.UltraGrid_User_List.DisplayLayout.Rows.ExpandAll(True)
         Me.UltraGrid_User_List.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UltraGrid_User_List.Location = New System.Drawing.Point(0, 31)
         Me.UltraGrid_User_List.Name = "UltraGrid_User_List"

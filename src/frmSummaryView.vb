@@ -30,10 +30,10 @@ Public Class frmSummaryView
         Dim intHeight As Integer = m_frmParent.Size.Height
         Dim intWidth As Integer = m_frmParent.Size.Width
 
-        ' The menu panel width is taken from a quarter of the parent's height, e.g. a parent 800
-        ' high gives a 200 wide menu. SplitContainer throws if the value falls outside its panel
+        ' The menu panel width is taken from a quarter of the parent's width, e.g. a parent 800
+        ' wide gives a 200 wide menu. SplitContainer throws if the value falls outside its panel
         ' minimum sizes.
-        SplitContainer1.SplitterDistance = CInt(intHeight * 0.25)
+        SplitContainer1.SplitterDistance = CInt(intWidth * 0.25)
 
     End Sub
 
