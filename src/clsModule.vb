@@ -42,10 +42,18 @@ Module clsModule
     End Function
 
     ''' <summary>
-    ''' Opens the dashboard in a maximized parent window; the argument Main_User_List opens the user
-    ''' list there instead.
+    ''' Opens the main window; the argument Main_User_List opens the user list there instead of the
+    ''' dashboard.
     ''' </summary>
     Sub Main(ByVal args() As String)
+        Application.Run(CreateMainWindow(args))
+    End Sub
+
+    ''' <summary>
+    ''' A maximized parent window titled SelreVex holding the dashboard, or the user list when the
+    ''' first argument is Main_User_List.
+    ''' </summary>
+    Public Function CreateMainWindow(ByVal args() As String) As Form
         Dim frmParent As New Form With {.IsMdiContainer = True, .WindowState = FormWindowState.Maximized, .Text = "SelreVex"}
         Dim frmChild As Form
         If args.Length > 0 AndAlso args(0) = "Main_User_List" Then
@@ -55,7 +63,7 @@ Module clsModule
         End If
         frmChild.MdiParent = frmParent
         frmChild.Show()
-        Application.Run(frmParent)
-    End Sub
+        Return frmParent
+    End Function
 
 End Module

@@ -1,0 +1,92 @@
+Imports Infragistics.Win.UltraWinGrid
+
+Public Class DashboardTests
+    Inherits TestDatabase
+
+    Private Shared Function Names(ByVal grid As UltraGrid) As String()
+        Return grid.Rows.Select(Function(r) CStr(r.Cells("Name").Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ReconcileErrorsAtLoadShowEachContactWithItsActiveErrorsAndTheirButtons()
+        Dim shift As Guid = AddType("Start Shift")
+        Dim ann As Guid = AddContact("Ann", "Smith")
+        Dim bob As Guid = AddContact("Bob", "Jones")
+        Dim cat As Guid = AddContact("Cat", "Brown")
+        AddContact("Dan", "White")
+        AddError(AddTransaction(ann, shift, Now.AddHours(-3)), "Missing end")
+        AddError(AddTransaction(ann, shift, Now.AddHours(-2)), "Double start")
+        AddError(AddTransaction(bob, shift, Now.AddHours(-1)), "Missing end")
+        AddError(AddTransaction(cat, shift, Now.AddHours(-1)), "Resolved", active:=False)
+
+        Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+
+        Assert.Equal("Reconcile Errors...", dashboard.lblTitle.Text)
+        Assert.Equal({"Jones, Bob", "Smith, Ann"}, Names(dashboard.dgErrors))
+        Dim annErrors As RowsCollection = dashboard.dgErrors.Rows(1).ChildRows
+        Assert.Equal({"Missing end", "Double start"}, annErrors.Select(Function(r) CStr(r.Cells("ErrorLogDescription").Value)))
+        Assert.Equal("Edit", ShownText(dashboard.dgErrors, annErrors(0), "Edit"))
+        Assert.Equal("Cancel", ShownText(dashboard.dgErrors, annErrors(1), "Cancel"))
+        Assert.IsType(Of DataGridViewButtonCell)(ViewCell(dashboard.dgErrors, annErrors(1), "Cancel"))
+        dashboard.MdiParent.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LiveDataFromTheMenuShowsTheLastDaysActiveTransactionsNewestFirst()
+        Dim startShift As Guid = AddType("Start Shift")
+        Dim endShift As Guid = AddType("End Shift")
+        Dim ann As Guid = AddContact("Ann", "Smith")
+        Dim bob As Guid = AddContact("Bob", "Jones")
+        AddTransaction(ann, startShift, Now.AddHours(-5))
+        AddTransaction(bob, endShift, Now.AddHours(-1))
+        AddTransaction(bob, startShift, Now.AddHours(-2), active:=False)
+        AddTransaction(ann, endShift, Now.AddDays(-2))
+
+        Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+        Dim menu As TreeView = dashboard.SubMenu
+        menu.SelectedNode = menu.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "Live Data")
+
+        Assert.Equal("Live Data...", dashboard.lblTitle.Text)
+        Assert.True(dashboard.dgLiveData.Visible)
+        Assert.False(dashboard.dgErrors.Visible)
+        Assert.Equal({"Jones, Bob", "Smith, Ann"}, Names(dashboard.dgLiveData))
+        Dim first As UltraGridRow = dashboard.dgLiveData.Rows(1)
+        Assert.Equal("Start Shift", ShownText(dashboard.dgLiveData, first, "TransactionTypeDescription"))
+        Assert.Equal(Now.AddHours(-5).ToString("HH:mm"), ShownText(dashboard.dgLiveData, first, "TransactionDateTime"))
+        Assert.Equal(Color.Red, ViewCell(dashboard.dgLiveData, first, "Name").OwningRow.DefaultCellStyle.ForeColor)
+        dashboard.MdiParent.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ActiveMessagesLoadWithTheirContactsNames()
+        Dim ann As Guid = AddContact("Ann", "Smith")
+        Execute("INSERT INTO tMessage VALUES (@p0, 'Call the office', @p1, @p2, @p2, 1)", Guid.NewGuid(), ann, Now)
+        Execute("INSERT INTO tMessage VALUES (@p0, 'Old news', @p1, @p2, @p2, 0)", Guid.NewGuid(), ann, Now)
+
+        Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+
+        Dim message As UltraGridRow = dashboard.dgMessages.Rows.Single()
+        Assert.Equal("Call the office", message.Cells("MessageDescription").Value)
+        Assert.Equal("Smith, Ann", ShownText(dashboard.dgMessages, message, "ContactID"))
+        dashboard.MdiParent.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelOnAnErrorRowDeactivatesItOnlyWhenTheUserAnswersYes()
+        Dim ann As Guid = AddContact("Ann", "Smith")
+        Dim errorLog As Guid = AddError(AddTransaction(ann, AddType("Start Shift"), Now.AddHours(-1)), "Missing end")
+        Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+
+        WhenDialogOpens("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.No)
+        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(0).ChildRows(0), "Cancel")
+        Assert.True(ErrorIsActive(errorLog))
+        Assert.Single(dashboard.dgErrors.Rows(0).ChildRows)
+
+        WhenDialogOpens("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes)
+        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(0).ChildRows(0), "Cancel")
+        Assert.False(ErrorIsActive(errorLog))
+        Assert.Empty(dashboard.dgErrors.Rows)
+        dashboard.MdiParent.Close()
+    End Sub
+
+End Class

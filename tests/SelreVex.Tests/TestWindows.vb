@@ -1,0 +1,58 @@
+Imports System.Reflection
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' Drives the program's windows as a user does: opens them through the program's start, clicks
+''' and types in the grids' cells, and answers the dialogs they open.
+''' </summary>
+Public Module TestWindows
+
+    ''' <summary>The main window as the start builds it, shown, with its child window.</summary>
+    Public Function OpenMainWindow(Of T As Form)(ParamArray args() As String) As T
+        Dim parent As Form = SelreVex.CreateMainWindow(args)
+        parent.Show()
+        Application.DoEvents()
+        Return CType(parent.MdiChildren(0), T)
+    End Function
+
+    Public Function View(ByVal grid As Control) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    Public Function ViewCell(ByVal grid As UltraGrid, ByVal row As UltraGridRow, ByVal key As String) As DataGridViewCell
+        Dim viewRow As DataGridViewRow = View(grid).Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Tag Is row)
+        Dim viewColumn As DataGridViewColumn = View(grid).Columns.Cast(Of DataGridViewColumn)().Single(Function(c) row.Band.Columns.Contains(CType(c.Tag, UltraGridColumn)) AndAlso CType(c.Tag, UltraGridColumn).Key = key)
+        Return viewRow.Cells(viewColumn.Index)
+    End Function
+
+    ''' <summary>The text the grid shows in a row's cell.</summary>
+    Public Function ShownText(ByVal grid As UltraGrid, ByVal row As UltraGridRow, ByVal key As String) As String
+        Return CStr(ViewCell(grid, row, key).Value)
+    End Function
+
+    Public Sub ClickCell(ByVal grid As UltraGrid, ByVal row As UltraGridRow, ByVal key As String)
+        Dim cell As DataGridViewCell = ViewCell(grid, row, key)
+        Invoke(View(grid), "OnCellContentClick", New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex))
+    End Sub
+
+    Public Sub PressKey(ByVal control As Control, ByVal key As Keys)
+        Invoke(control, "OnKeyDown", New KeyEventArgs(key))
+    End Sub
+
+    Private Sub Invoke(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
+    End Sub
+
+    ''' <summary>Runs answer on the next modal window that opens whose type name is typeName.</summary>
+    Public Sub WhenDialogOpens(ByVal typeName As String, ByVal answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
+                                   If dialog Is Nothing Then Return
+                                   timer.Stop()
+                                   answer(dialog)
+                               End Sub
+        timer.Start()
+    End Sub
+
+End Module
