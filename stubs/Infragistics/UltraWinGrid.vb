@@ -353,8 +353,8 @@ Namespace Win.UltraWinGrid
 
         Public ReadOnly Property DisplayLayout As New UltraGridLayout
         Public Property DataSource As Object
-        Public Property ActiveRow As UltraGridRow
         Private ReadOnly m_view As New DataGridView
+        Private m_activeRow As UltraGridRow
         Private m_rendering As Boolean
 
         Sub New()
@@ -371,6 +371,19 @@ Namespace Win.UltraWinGrid
             AddHandler m_view.CurrentCellDirtyStateChanged, AddressOf View_CurrentCellDirtyStateChanged
             AddHandler m_view.KeyDown, AddressOf View_KeyDown
         End Sub
+
+        ''' <summary>The row the user last clicked; setting it moves the grid's current row there.</summary>
+        Public Property ActiveRow As UltraGridRow
+            Get
+                Return m_activeRow
+            End Get
+            Set(ByVal value As UltraGridRow)
+                If value Is m_activeRow Then Return
+                m_activeRow = value
+                Dim viewRow As DataGridViewRow = m_view.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Tag Is value)
+                If viewRow IsNot Nothing Then m_view.CurrentCell = viewRow.Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible)
+            End Set
+        End Property
 
         Public ReadOnly Property Rows As RowsCollection
             Get

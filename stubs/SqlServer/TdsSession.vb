@@ -40,7 +40,8 @@ Public Class TdsSession
                 End Select
                 SendMessage(reply.ToArray())
             Loop
-        Catch ex As IOException
+        Catch ex As Exception
+            Console.Error.WriteLine("connection closed: " & ex.Message)
         Finally
             m_client.Close()
         End Try

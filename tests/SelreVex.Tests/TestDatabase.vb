@@ -12,24 +12,22 @@ Public Class TestDatabase
     End Sub
 
     Public Shared Function Execute(ByVal sql As String, ParamArray values() As Object) As Integer
-        Using connection As New SqlConnection(SelreVex.gConnectionString)
-            Dim command As New SqlCommand(sql, connection)
-            For i As Integer = 0 To values.Length - 1
-                command.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            connection.Open()
-            Return command.ExecuteNonQuery()
-        End Using
+        Return CInt(Run(sql, values, Function(command) command.ExecuteNonQuery()))
     End Function
 
     Public Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Return Run(sql, values, Function(command) command.ExecuteScalar())
+    End Function
+
+    ''' <summary>Runs sql with the values as @p0, @p1 and so on.</summary>
+    Private Shared Function Run(ByVal sql As String, ByVal values() As Object, ByVal execute As Func(Of SqlCommand, Object)) As Object
         Using connection As New SqlConnection(SelreVex.gConnectionString)
             Dim command As New SqlCommand(sql, connection)
             For i As Integer = 0 To values.Length - 1
                 command.Parameters.AddWithValue("@p" & i, values(i))
             Next
             connection.Open()
-            Return command.ExecuteScalar()
+            Return execute(command)
         End Using
     End Function
 
