@@ -54,6 +54,11 @@ Public Class DashboardTests
         Assert.Equal("Start Shift", ShownText(dashboard.dgLiveData, first, "TransactionTypeDescription"))
         Assert.Equal(Now.AddHours(-5).ToString("HH:mm"), ShownText(dashboard.dgLiveData, first, "TransactionDateTime"))
         Assert.Equal(Color.Red, ViewCell(dashboard.dgLiveData, first, "Name").OwningRow.DefaultCellStyle.ForeColor)
+
+        menu.SelectedNode = menu.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "Reconcile Error")
+        Assert.Equal("Reconcile Errors...", dashboard.lblTitle.Text)
+        Assert.True(dashboard.dgErrors.Visible)
+        Assert.False(dashboard.dgLiveData.Visible)
         dashboard.MdiParent.Close()
     End Sub
 
@@ -74,18 +79,21 @@ Public Class DashboardTests
     <Fact>
     Public Sub CancelOnAnErrorRowDeactivatesItOnlyWhenTheUserAnswersYes()
         Dim ann As Guid = AddContact("Ann", "Smith")
-        Dim errorLog As Guid = AddError(AddTransaction(ann, AddType("Start Shift"), Now.AddHours(-1)), "Missing end")
+        Dim shift As Guid = AddType("Start Shift")
+        Dim errorLog As Guid = AddError(AddTransaction(ann, shift, Now.AddHours(-1)), "Missing end")
+        Dim otherError As Guid = AddError(AddTransaction(AddContact("Bob", "Jones"), shift, Now.AddHours(-1)), "Missing end")
         Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
 
         WhenDialogOpens("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.No)
-        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(0).ChildRows(0), "Cancel")
+        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(1).ChildRows(0), "Cancel")
         Assert.True(ErrorIsActive(errorLog))
-        Assert.Single(dashboard.dgErrors.Rows(0).ChildRows)
+        Assert.Equal(2, dashboard.dgErrors.Rows.Count)
 
         WhenDialogOpens("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes)
-        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(0).ChildRows(0), "Cancel")
+        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(1).ChildRows(0), "Cancel")
         Assert.False(ErrorIsActive(errorLog))
-        Assert.Empty(dashboard.dgErrors.Rows)
+        Assert.True(ErrorIsActive(otherError))
+        Assert.Equal("Jones, Bob", dashboard.dgErrors.Rows.Single().Cells("Name").Value)
         dashboard.MdiParent.Close()
     End Sub
 

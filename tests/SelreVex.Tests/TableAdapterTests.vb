@@ -71,4 +71,14 @@ Public Class TableAdapterTests
         Assert.Equal(0, menuAdapter.Delete(menuID, "Users", "User list", 1, 2, 3, True))
     End Sub
 
+    <Fact>
+    Public Sub AnInsertOfAnExistingKeyIsRefused()
+        Dim adapter As New xContactTableAdapter
+        Dim id As Guid = Guid.NewGuid()
+        InsertContact(adapter, id)
+
+        Assert.Throws(Of SqlClient.SqlException)(Function() InsertContact(adapter, id))
+        Assert.Single(adapter.GetData().Rows)
+    End Sub
+
 End Class

@@ -60,4 +60,24 @@ Public Class TimeSheetEditTests
         dashboard.MdiParent.Close()
     End Sub
 
+    <Fact>
+    Public Sub TheMissingTransactionAddedInTheEditorIsSavedForTheContactWithTheChosenAction()
+        AddType("End Shift")
+        Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+        WhenDialogOpens("frmTimeSheetEdit", Sub(dialog)
+                                                 Dim editor As SelreVex.frmTimeSheetEdit = CType(dialog, SelreVex.frmTimeSheetEdit)
+                                                 editor.btnAdd.PerformClick()
+                                                 Dim added As UltraGridRow = editor.dgTransactions.Rows(2)
+                                                 ViewCell(editor.dgTransactions, added, "TransactionDateTime").Value = m_errorTime.AddSeconds(20).ToString()
+                                                 ViewCell(editor.dgTransactions, added, "TransactionTypeID").Value = "End Shift"
+                                                 editor.btnOK.PerformClick()
+                                             End Sub)
+        ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(0).ChildRows(0), "Edit")
+
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tTransactions INNER JOIN tTransactionType ON tTransactions.TransactionTypeID = tTransactionType.TransactionTypeID " _
+                                  & "WHERE TransactionDateTime = @p0 AND TransactionTypeDescription = 'End Shift' AND TransactionIsActive = 1 AND ContactID = @p1 AND TransactionCreatedDate > @p2",
+                                    m_errorTime.AddSeconds(20), Scalar("SELECT ContactID FROM tTransactions WHERE TransactionID = @p0", m_inWindow), Now.AddMinutes(-1))))
+        dashboard.MdiParent.Close()
+    End Sub
+
 End Class
