@@ -9,12 +9,10 @@ Namespace Win.UltraWinGrid
     Public Enum AllowAddNew
         [Default]
         No
-        Yes
     End Enum
 
     Public Enum SelectType
         [Default]
-        None
         [Single]
         Extended
     End Enum
@@ -128,14 +126,12 @@ Namespace Win.UltraWinGrid
     End Class
 
     Public Class UltraGridBand
-        Public ReadOnly Property Key As String
         Public Property Index As Integer
         Public ReadOnly Property Header As New HeaderBase
         Public ReadOnly Property Columns As New ColumnsCollection
         Public ReadOnly Property Override As New UltraGridOverride
 
         Sub New(ByVal key As String, ByVal parentIndex As Integer)
-            Me.Key = key
         End Sub
     End Class
 
@@ -196,8 +192,8 @@ Namespace Win.UltraWinGrid
     End Class
 
     Public Class UltraGridCell
-        Public ReadOnly Property Row As UltraGridRow
-        Public ReadOnly Property Column As UltraGridColumn
+        Friend ReadOnly Row As UltraGridRow
+        Friend ReadOnly Column As UltraGridColumn
         Public ReadOnly Property Appearance As New Appearance
 
         Sub New(ByVal row As UltraGridRow, ByVal column As UltraGridColumn)
@@ -238,7 +234,7 @@ Namespace Win.UltraWinGrid
         Public ReadOnly Property Cells As CellsCollection
         Public ReadOnly Property Appearance As New Appearance
         Public ReadOnly Property ChildRows As New RowsCollection
-        Public Property Expanded As Boolean
+        Friend Expanded As Boolean
         Friend ReadOnly DataRow As DataRow
 
         Sub New(ByVal band As UltraGridBand, ByVal dataRow As DataRow)
@@ -265,11 +261,6 @@ Namespace Win.UltraWinGrid
 
     Public Class InitializeLayoutEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Layout As UltraGridLayout
-
-        Sub New(ByVal layout As UltraGridLayout)
-            Me.Layout = layout
-        End Sub
     End Class
 
     Public Class InitializeRowEventArgs
@@ -410,7 +401,7 @@ Namespace Win.UltraWinGrid
                 End If
                 layout.Rows.Add(row)
             Next
-            RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(layout))
+            RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs)
             For Each row As UltraGridRow In layout.Rows
                 RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(row))
                 For Each child As UltraGridRow In row.ChildRows
