@@ -15,6 +15,6 @@ for _ in $(seq 50); do
 done
 
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
+MONO_IOMAP=all timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" \
     mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     tests/SelreVex.Tests/bin/Release/net48/SelreVex.Tests.dll -parallel none -noappdomain
