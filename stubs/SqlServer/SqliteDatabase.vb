@@ -27,23 +27,21 @@ Public Class SqliteDatabase
         m_connection = New SqliteConnection("Data Source=" & dataFile)
         m_connection.Open()
         If isNew AndAlso schemaScript IsNot Nothing Then
-            Execute(File.ReadAllText(schemaScript), New Dictionary(Of String, Object))
+            Execute(File.ReadAllText(schemaScript), New Dictionary(Of String, Object), New List(Of StatementResult))
         End If
     End Sub
 
     ''' <summary>
-    ''' Runs each statement of the batch in turn; the first one SQLite rejects throws, after the
-    ''' results of those before it.
+    ''' Runs each statement of the batch in turn, adding its result to done; the first one SQLite
+    ''' rejects throws, after the results of those before it.
     ''' </summary>
-    Public Function Execute(ByVal batch As String, ByVal parameters As Dictionary(Of String, Object), Optional ByVal done As List(Of StatementResult) = Nothing) As List(Of StatementResult)
-        If done Is Nothing Then done = New List(Of StatementResult)
+    Public Sub Execute(ByVal batch As String, ByVal parameters As Dictionary(Of String, Object), ByVal done As List(Of StatementResult))
         SyncLock m_connection
             For Each statement As String In SplitStatements(batch)
                 done.Add(Run(Translate(statement), parameters))
             Next
         End SyncLock
-        Return done
-    End Function
+    End Sub
 
     Private Function Run(ByVal statement As String, ByVal parameters As Dictionary(Of String, Object)) As StatementResult
         Dim result As New StatementResult

@@ -129,14 +129,14 @@ Public Class TdsSession
         WriteBVarChar(w, oldValue)
     End Sub
 
-    Private Function ReadBatch(ByVal message() As Byte) As Func(Of List(Of StatementResult), List(Of StatementResult))
+    Private Function ReadBatch(ByVal message() As Byte) As Action(Of List(Of StatementResult))
         Dim headers As Integer = BitConverter.ToInt32(message, 0)
         Dim sql As String = Encoding.Unicode.GetString(message, headers, message.Length - headers)
-        Return Function(done) m_database.Execute(sql, New Dictionary(Of String, Object), done)
+        Return Sub(done) m_database.Execute(sql, New Dictionary(Of String, Object), done)
     End Function
 
     ''' <summary>An RPC call of sp_executesql: the statement, the declarations, then the values.</summary>
-    Private Function ReadRpc(ByVal message() As Byte) As Func(Of List(Of StatementResult), List(Of StatementResult))
+    Private Function ReadRpc(ByVal message() As Byte) As Action(Of List(Of StatementResult))
         Dim r As New BinaryReader(New MemoryStream(message), Encoding.Unicode)
         r.BaseStream.Position = BitConverter.ToInt32(message, 0)
         Dim nameLength As Integer = r.ReadUInt16()
@@ -152,7 +152,7 @@ Public Class TdsSession
         For Each value As KeyValuePair(Of String, Object) In values.Skip(2)
             parameters(value.Key) = value.Value
         Next
-        Return Function(done) m_database.Execute(CStr(values(0).Value), parameters, done)
+        Return Sub(done) m_database.Execute(CStr(values(0).Value), parameters, done)
     End Function
 
     ''' <summary>Reads a parameter's TYPE_INFO and value; DBNull for NULL.</summary>
@@ -223,7 +223,7 @@ Public Class TdsSession
     ''' Runs the statements and writes each one's result: COLMETADATA and ROWs for a SELECT, then a
     ''' DONE (DONEINPROC inside a procedure call) with its row count; an ERROR token ends the batch.
     ''' </summary>
-    Private Sub WriteResults(ByVal w As BinaryWriter, ByVal execute As Func(Of List(Of StatementResult), List(Of StatementResult)), ByVal isRpc As Boolean)
+    Private Sub WriteResults(ByVal w As BinaryWriter, ByVal execute As Action(Of List(Of StatementResult)), ByVal isRpc As Boolean)
         Dim results As New List(Of StatementResult)
         Dim failure As Exception = Nothing
         Try
