@@ -54,7 +54,10 @@ Namespace Win.UltraWinTree
         End Sub
     End Class
 
-    ''' <summary>A tree of nodes; selecting a node raises AfterSelect and makes it the ActiveNode.</summary>
+    ''' <summary>
+    ''' A tree of nodes; selecting a node raises AfterSelect and makes it the ActiveNode. The node
+    ''' that TreeView selects by itself when it takes focus raises no AfterSelect.
+    ''' </summary>
     Public Class UltraTree
         Inherits TreeView
         Implements ISupportInitialize
@@ -62,6 +65,7 @@ Namespace Win.UltraWinTree
         Public Shadows Event AfterSelect(ByVal sender As Object, ByVal e As SelectEventArgs)
 
         Public Shadows ReadOnly Property Nodes As TreeNodesCollection
+        Private m_takingFocus As Boolean
         Public Property DrawsFocusRect As DefaultableBoolean
         Public Property ImageTransparentColor As Color
         Public Property NodeConnectorColor As Color
@@ -90,9 +94,18 @@ Namespace Win.UltraWinTree
             Next
         End Sub
 
+        Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+            m_takingFocus = True
+            Try
+                MyBase.OnGotFocus(e)
+            Finally
+                m_takingFocus = False
+            End Try
+        End Sub
+
         Protected Overrides Sub OnAfterSelect(ByVal e As TreeViewEventArgs)
             MyBase.OnAfterSelect(e)
-            RaiseEvent AfterSelect(Me, New SelectEventArgs)
+            If Not m_takingFocus Then RaiseEvent AfterSelect(Me, New SelectEventArgs)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -31,6 +31,12 @@ Public Class DashboardTests
         dashboard.MdiParent.Close()
     End Sub
 
+    ''' <summary>One click of the mouse on a node of the dashboard's side menu.</summary>
+    Private Shared Sub ClickMenu(ByVal dashboard As SelreVex.frmSummaryView, ByVal text As String)
+        Dim node As TreeNode = CType(dashboard.SubMenu, TreeView).Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = text)
+        ClickAt(dashboard.SubMenu, New Point(node.Bounds.Left + 5, node.Bounds.Top + node.Bounds.Height \ 2))
+    End Sub
+
     <Fact>
     Public Sub LiveDataFromTheMenuShowsTheLastDaysActiveTransactionsNewestFirst()
         Dim startShift As Guid = AddType("Start Shift")
@@ -43,8 +49,8 @@ Public Class DashboardTests
         AddTransaction(ann, endShift, Now.AddDays(-2))
 
         Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
-        Dim menu As TreeView = dashboard.SubMenu
-        menu.SelectedNode = menu.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "Live Data")
+        dashboard.MdiParent.Size = New Size(1000, 700)
+        ClickMenu(dashboard, "Live Data")
 
         Assert.Equal("Live Data...", dashboard.lblTitle.Text)
         Assert.True(dashboard.dgLiveData.Visible)
@@ -55,7 +61,7 @@ Public Class DashboardTests
         Assert.Equal(Now.AddHours(-5).ToString("HH:mm"), ShownText(dashboard.dgLiveData, first, "TransactionDateTime"))
         Assert.Equal(Color.Red, ViewCell(dashboard.dgLiveData, first, "Name").OwningRow.DefaultCellStyle.ForeColor)
 
-        menu.SelectedNode = menu.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "Reconcile Error")
+        ClickMenu(dashboard, "Reconcile Error")
         Assert.Equal("Reconcile Errors...", dashboard.lblTitle.Text)
         Assert.True(dashboard.dgErrors.Visible)
         Assert.False(dashboard.dgLiveData.Visible)

@@ -35,6 +35,22 @@ Public Module TestWindows
         Invoke(View(grid), "OnCellContentClick", New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex))
     End Sub
 
+    ''' <summary>Clicks a point of a control with the mouse of the display (xdotool), as a user does.</summary>
+    Public Sub ClickAt(ByVal control As Control, ByVal point As Point)
+        Dim onScreen As Point = control.PointToScreen(point)
+        XDoTool("mousemove --sync " & onScreen.X & " " & onScreen.Y & " click 1")
+    End Sub
+
+    ''' <summary>Runs xdotool, then lets the program handle the input it made for half a second.</summary>
+    Private Sub XDoTool(ByVal args As String)
+        Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False}).WaitForExit()
+        Dim handled As DateTime = Now.AddMilliseconds(500)
+        While Now < handled
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
     Public Sub PressKey(ByVal control As Control, ByVal key As Keys)
         Invoke(control, "OnKeyDown", New KeyEventArgs(key))
     End Sub
