@@ -68,11 +68,12 @@ Public Class frmTimeSheetEdit
     End Sub
 
     ''' <summary>
-    ''' Adds the contact's missing transaction at the window's start, active, for the user to set
-    ''' its time and action.
+    ''' Adds the contact's missing transaction at the window's start, active, with the first action
+    ''' of the list, for the user to set its time and action.
     ''' </summary>
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        dstTransactions1.tTransactions.AddtTransactionsRow(Guid.NewGuid, m_StartDateTime, Guid.Empty, True, Now, "", False, m_ContactID, Guid.Empty, False).SetAbsentTypeIDNull()
+        Dim firstTypeID As Guid = CType(CType(cmbTransactionType.DataSource, DataSet).Tables(0).Rows(0)("TransactionTypeID"), Guid)
+        dstTransactions1.tTransactions.AddtTransactionsRow(Guid.NewGuid, m_StartDateTime, firstTypeID, True, Now, "", False, m_ContactID, Guid.Empty, False).SetAbsentTypeIDNull()
 
         dgTransactions.DataBind()
     End Sub

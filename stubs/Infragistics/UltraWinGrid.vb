@@ -332,7 +332,8 @@ Namespace Win.UltraWinGrid
     ''' <summary>
     ''' A grid over a DataTable, or over a DataSet whose first table's first relation gives the child
     ''' band. Binding raises InitializeLayout once and InitializeRow for every row, then shows the
-    ''' rows: each parent row with its child rows under it once expanded.
+    ''' rows: each parent row with its child rows under it once expanded. A user edits a cell of a
+    ''' column with a ValueList by picking one of its texts from a drop-down list put over the cell.
     ''' </summary>
     Public Class UltraGrid
         Inherits Control
@@ -345,6 +346,8 @@ Namespace Win.UltraWinGrid
         Public ReadOnly Property DisplayLayout As New UltraGridLayout
         Public Property DataSource As Object
         Private ReadOnly m_view As New DataGridView
+        Private ReadOnly m_list As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Visible = False}
+        Private m_listCell As DataGridViewCell
         Private m_activeRow As UltraGridRow
         Private m_rendering As Boolean
 
@@ -356,6 +359,11 @@ Namespace Win.UltraWinGrid
             m_view.RowHeadersVisible = False
             m_view.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             Controls.Add(m_view)
+            m_view.Controls.Add(m_list)
+            AddHandler m_view.CellBeginEdit, AddressOf View_CellBeginEdit
+            AddHandler m_view.CellClick, AddressOf View_CellClick
+            AddHandler m_list.SelectedIndexChanged, AddressOf List_SelectedIndexChanged
+            AddHandler m_list.Leave, AddressOf List_Leave
             AddHandler m_view.CellContentClick, AddressOf View_CellContentClick
             AddHandler m_view.CellValueChanged, AddressOf View_CellValueChanged
             AddHandler m_view.CurrentCellChanged, AddressOf View_CurrentCellChanged
@@ -372,7 +380,7 @@ Namespace Win.UltraWinGrid
                 If value Is m_activeRow Then Return
                 m_activeRow = value
                 Dim viewRow As DataGridViewRow = m_view.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) r.Tag Is value)
-                If viewRow IsNot Nothing Then m_view.CurrentCell = viewRow.Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible)
+                If viewRow IsNot Nothing AndAlso (m_view.CurrentCell Is Nothing OrElse m_view.CurrentCell.OwningRow IsNot viewRow) Then m_view.CurrentCell = viewRow.Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible)
             End Set
         End Property
 
@@ -426,6 +434,7 @@ Namespace Win.UltraWinGrid
         ''' <summary>Shows the visible columns of every band and the rows, children under their parent.</summary>
         Friend Sub Render()
             m_rendering = True
+            List_Leave(Nothing, Nothing)
             m_view.Rows.Clear()
             m_view.Columns.Clear()
             Dim size As Single = DisplayLayout.Appearance.FontData.SizeInPoints
@@ -472,11 +481,6 @@ Namespace Win.UltraWinGrid
                         viewCell = New DataGridViewButtonCell
                     ElseIf column.DataType Is GetType(Boolean) Then
                         viewCell = New DataGridViewCheckBoxCell
-                    ElseIf column.ValueList IsNot Nothing AndAlso Not m_view.ReadOnly AndAlso Not viewColumn.ReadOnly Then
-                        Dim combo As New DataGridViewComboBoxCell
-                        combo.Items.AddRange(column.ValueList.Texts())
-                        If Not combo.Items.Contains(text) Then combo.Items.Add(text)
-                        viewCell = combo
                     End If
                     viewCell.Value = If(column.DataType Is GetType(Boolean), cell.Value, text)
                     If Not cell.Appearance.ForeColor.IsEmpty Then viewCell.Style.ForeColor = cell.Appearance.ForeColor
@@ -505,7 +509,41 @@ Namespace Win.UltraWinGrid
         End Sub
 
         Private Sub View_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If TypeOf m_view.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf m_view.CurrentCell Is DataGridViewComboBoxCell Then m_view.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            If TypeOf m_view.CurrentCell Is DataGridViewCheckBoxCell Then m_view.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        ''' <summary>A click on an editable cell of a ValueList column begins its edit.</summary>
+        Private Sub View_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso CType(m_view.Columns(e.ColumnIndex).Tag, UltraGridColumn).ValueList IsNot Nothing Then m_view.BeginEdit(False)
+        End Sub
+
+        ''' <summary>
+        ''' Editing a cell of a ValueList column (a click, F2 or a key) shows the list's texts in a
+        ''' drop-down list over the cell, with the cell's text picked, in place of the text box.
+        ''' </summary>
+        Private Sub View_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
+            Dim column As UltraGridColumn = CType(m_view.Columns(e.ColumnIndex).Tag, UltraGridColumn)
+            If column.ValueList Is Nothing Then Return
+            e.Cancel = True
+            Dim cell As DataGridViewCell = m_view.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            m_listCell = Nothing
+            m_list.Items.Clear()
+            m_list.Items.AddRange(column.ValueList.Texts())
+            m_list.SelectedItem = cell.Value
+            m_listCell = cell
+            m_list.Bounds = m_view.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+            m_list.Visible = True
+            m_list.Focus()
+        End Sub
+
+        ''' <summary>The text picked in the drop-down list becomes the cell's, and so writes the bound row.</summary>
+        Private Sub List_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+            If m_listCell IsNot Nothing AndAlso m_list.SelectedItem IsNot Nothing Then m_listCell.Value = m_list.SelectedItem
+        End Sub
+
+        Private Sub List_Leave(ByVal sender As Object, ByVal e As EventArgs)
+            m_listCell = Nothing
+            m_list.Visible = False
         End Sub
 
         ''' <summary>An edited cell writes its value to the bound row.</summary>

@@ -41,6 +41,18 @@ Public Module TestWindows
         XDoTool("mousemove --sync " & onScreen.X & " " & onScreen.Y & " click 1")
     End Sub
 
+    ''' <summary>Clicks the middle of a row's cell with the mouse of the display.</summary>
+    Public Sub ClickCellWithTheMouse(ByVal grid As UltraGrid, ByVal row As UltraGridRow, ByVal key As String)
+        Dim cell As DataGridViewCell = ViewCell(grid, row, key)
+        Dim bounds As Rectangle = View(grid).GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        ClickAt(View(grid), New Point(bounds.Left + bounds.Width \ 2, bounds.Top + bounds.Height \ 2))
+    End Sub
+
+    ''' <summary>Presses keys on the keyboard of the display (xdotool key names, such as Down or F2).</summary>
+    Public Sub TypeKeys(ByVal keys As String)
+        XDoTool("key " & keys)
+    End Sub
+
     ''' <summary>Runs xdotool, then lets the program handle the input it made for half a second.</summary>
     Private Sub XDoTool(ByVal args As String)
         Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False}).WaitForExit()

@@ -60,22 +60,31 @@ Public Class TimeSheetEditTests
         dashboard.MdiParent.Close()
     End Sub
 
+    ''' <summary>
+    ''' The added transaction shows the list's first action (End Shift); a click on its Action cell
+    ''' and the Down key pick the next one (Start Shift), as a user picks it.
+    ''' </summary>
     <Fact>
     Public Sub TheMissingTransactionAddedInTheEditorIsSavedForTheContactWithTheChosenAction()
         AddType("End Shift")
         Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+        dashboard.MdiParent.Size = New Size(1000, 700)
+        Dim shownAtAdd As String = Nothing
         WhenDialogOpens("frmTimeSheetEdit", Sub(dialog)
                                                  Dim editor As SelreVex.frmTimeSheetEdit = CType(dialog, SelreVex.frmTimeSheetEdit)
                                                  editor.btnAdd.PerformClick()
                                                  Dim added As UltraGridRow = editor.dgTransactions.Rows(2)
+                                                 shownAtAdd = ShownText(editor.dgTransactions, added, "TransactionTypeID")
                                                  ViewCell(editor.dgTransactions, added, "TransactionDateTime").Value = m_errorTime.AddSeconds(20).ToString()
-                                                 ViewCell(editor.dgTransactions, added, "TransactionTypeID").Value = "End Shift"
+                                                 ClickCellWithTheMouse(editor.dgTransactions, added, "TransactionTypeID")
+                                                 TypeKeys("Down")
                                                  editor.btnOK.PerformClick()
                                              End Sub)
         ClickCell(dashboard.dgErrors, dashboard.dgErrors.Rows(0).ChildRows(0), "Edit")
 
+        Assert.Equal("End Shift", shownAtAdd)
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tTransactions INNER JOIN tTransactionType ON tTransactions.TransactionTypeID = tTransactionType.TransactionTypeID " _
-                                  & "WHERE TransactionDateTime = @p0 AND TransactionTypeDescription = 'End Shift' AND TransactionIsActive = 1 AND ContactID = @p1 AND TransactionCreatedDate > @p2",
+                                  & "WHERE TransactionDateTime = @p0 AND TransactionTypeDescription = 'Start Shift' AND TransactionIsActive = 1 AND ContactID = @p1 AND TransactionCreatedDate > @p2",
                                     m_errorTime.AddSeconds(20), Scalar("SELECT ContactID FROM tTransactions WHERE TransactionID = @p0", m_inWindow), Now.AddMinutes(-1))))
         dashboard.MdiParent.Close()
     End Sub
