@@ -49,8 +49,8 @@ Public Class frmSummaryView
     End Sub
 
     ''' <summary>
-    ''' Loads active clock transactions from the last 24 hours, newest first. Any exception leaves
-    ''' the grid showing its previous data.
+    ''' Loads active clock transactions from the last 24 hours, newest first. Any exception is shown
+    ''' to the user and leaves the grid showing its previous data.
     ''' </summary>
     Private Sub PopulatedgLiveData()
         Dim lds As New DataSet
@@ -81,7 +81,7 @@ Public Class frmSummaryView
             dgLiveData.DataBind()
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Live Data", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -128,7 +128,7 @@ Public Class frmSummaryView
 
     ''' <summary>
     ''' Builds a two-level grid: contacts with errors as parents, their error rows as children. Any
-    ''' exception leaves the grid showing its previous data.
+    ''' exception is shown to the user and leaves the grid showing its previous data.
     ''' </summary>
     Private Sub PopulatedgErrors()
 
@@ -166,7 +166,7 @@ Public Class frmSummaryView
             dgErrors.Rows.ExpandAll(True)
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Reconcile Errors", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -69,6 +69,27 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
+    Public Sub ReconcileErrorsThatCannotLoadAreReportedToTheUser()
+        Dim dashboard As SelreVex.frmSummaryView = OpenMainWindow(Of SelreVex.frmSummaryView)()
+        dashboard.MdiParent.Size = New Size(1000, 700)
+        Dim connectionString As String = SelreVex.gConnectionString
+        ' The database goes away: nothing listens on port 1.
+        SelreVex.gConnectionString = connectionString.Replace(",1433", ",1") & ";Connect Timeout=1"
+        Try
+            Dim caption As String = Nothing
+            WhenDialogOpens("MessageBoxForm", Sub(box)
+                                                  caption = box.Text
+                                                  box.DialogResult = DialogResult.OK
+                                              End Sub)
+            ClickMenu(dashboard, "Reconcile Error")
+            Assert.Equal("Reconcile Errors", caption)
+        Finally
+            SelreVex.gConnectionString = connectionString
+            dashboard.MdiParent.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ActiveMessagesLoadWithTheirContactsNames()
         Dim ann As Guid = AddContact("Ann", "Smith")
         Execute("INSERT INTO tMessage VALUES (@p0, 'Call the office', @p1, @p2, @p2, 1)", Guid.NewGuid(), ann, Now)
