@@ -249,7 +249,7 @@ Partial Class Main_User_List
         UltraGridColumn1.Header.VisiblePosition = 1
         UltraGridColumn2.Header.Caption = "Privilege"
         UltraGridColumn2.Header.VisiblePosition = 2
-        UltraGridBand1.Columns.AddRange(New Object() {UltraGridColumn1, UltraGridColumn2})
+        UltraGridBand1.Columns.AddRange(New Object() {UltraGridColumn1, UltraGridColumn2, UltraGridColumn5, UltraGridColumn6, UltraGridColumn7})
         UltraGridColumn3.Header.Caption = "User Name"
         UltraGridColumn3.Header.VisiblePosition = 1
         UltraGridColumn4.Header.Caption = "Privilege"
@@ -264,6 +264,7 @@ Partial Class Main_User_List
         UltraGridBand1.Override.RowAppearance = Appearance6
         UltraGridBand1.Override.SelectedRowAppearance = Appearance7
         UltraGridBand1.Override.SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
+        Me.UltraGrid_User_List.DisplayLayout.BandsSerializer.Add(UltraGridBand1)
         Me.UltraGrid_User_List.DisplayLayout.Rows.ExpandAll(True)
         Me.UltraGrid_User_List.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UltraGrid_User_List.Location = New System.Drawing.Point(0, 31)
@@ -281,6 +282,7 @@ Partial Class Main_User_List
         Me.ClientSize = New System.Drawing.Size(1007, 450)
         Me.Controls.Add(Me.UltraGrid_User_List)
         Me.Controls.Add(Me.tlbMain_User_List)
+        Me.Controls.Add(Me.UltraStatusBar_User_List)
         Me.Name = "Main_User_List"
         Me.tlbMain_User_List.ResumeLayout(False)
         Me.tlbMain_User_List.PerformLayout()

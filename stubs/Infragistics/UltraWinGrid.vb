@@ -113,7 +113,10 @@ Namespace Win.UltraWinGrid
         Public Property RowConnectorStyle As RowConnectorStyle
         Public ReadOnly Property GroupByBox As New GroupByBox
         Public ReadOnly Property Override As New UltraGridOverride
-        ''' <summary>Bands the designer keeps; binding builds Bands from the data.</summary>
+        ''' <summary>
+        ''' Bands the designer keeps; binding builds Bands from the data, each column with the caption
+        ''' and position of the designer's column of its key in the band of the same index.
+        ''' </summary>
         Public ReadOnly Property BandsSerializer As New List(Of UltraGridBand)
         Public ReadOnly Property Bands As New List(Of UltraGridBand)
         Public ReadOnly Property Rows As New RowsCollection
@@ -422,16 +425,27 @@ Namespace Win.UltraWinGrid
         Private Sub AddBand(ByVal table As DataTable)
             Dim band As New UltraGridBand(table.TableName, DisplayLayout.Bands.Count - 1)
             band.Index = DisplayLayout.Bands.Count
+            Dim designed As UltraGridBand = DisplayLayout.BandsSerializer.ElementAtOrDefault(band.Index)
             For Each dataColumn As DataColumn In table.Columns
                 Dim column As New UltraGridColumn(dataColumn.ColumnName)
                 column.Band = band
                 column.DataType = dataColumn.DataType
+                If designed IsNot Nothing AndAlso designed.Columns.Contains(column.Key) Then
+                    column.Header.Caption = designed.Columns(column.Key).Header.Caption
+                    column.Header.VisiblePosition = designed.Columns(column.Key).Header.VisiblePosition
+                ElseIf designed IsNot Nothing Then
+                    ' A column the designer did not place comes after those it did.
+                    column.Header.VisiblePosition = Integer.MaxValue
+                End If
                 band.Columns.Add(column)
             Next
             DisplayLayout.Bands.Add(band)
         End Sub
 
-        ''' <summary>Shows the visible columns of every band and the rows, children under their parent.</summary>
+        ''' <summary>
+        ''' Shows the visible columns of every band, in the order of their positions, and the rows,
+        ''' children under their parent.
+        ''' </summary>
         Friend Sub Render()
             m_rendering = True
             List_Leave(Nothing, Nothing)
@@ -441,7 +455,7 @@ Namespace Win.UltraWinGrid
             If size > 0 Then m_view.Font = New Font(Font.FontFamily, size)
             m_view.ReadOnly = DisplayLayout.Override.AllowUpdate = DefaultableBoolean.False
             For Each band As UltraGridBand In DisplayLayout.Bands
-                For Each column As UltraGridColumn In band.Columns
+                For Each column As UltraGridColumn In band.Columns.OrderBy(Function(c) c.Header.VisiblePosition)
                     If column.Hidden Then Continue For
                     Dim viewColumn As New DataGridViewTextBoxColumn
                     viewColumn.HeaderText = column.Header.Caption
