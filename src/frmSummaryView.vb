@@ -173,8 +173,7 @@ Public Class frmSummaryView
 
     Private Sub dgErrors_ClickCellButton(sender As Object, e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles dgErrors.ClickCellButton
 
-        Dim objErrorLogID As Object = dgErrors.ActiveRow.Cells("ErrorLogID").Value
-        Dim errlogGUID As Guid = If(objErrorLogID Is Nothing, Guid.Empty, CType(objErrorLogID, Guid))
+        Dim errlogGUID As Guid = CType(dgErrors.ActiveRow.Cells("ErrorLogID").Value, Guid)
 
         Dim errlogDateTime As DateTime = CDate(dgErrors.ActiveRow.Cells("TransactionDateTime").Value)
         Dim errlogDate As DateTime = CDate(dgErrors.ActiveRow.Cells("TransactionDateTime").Value)
@@ -183,7 +182,7 @@ Public Class frmSummaryView
         If e.Cell.Value = "Edit" Then
             ' Opens the timesheet for a two-minute window around the error, e.g. 09:00 gives 08:59
             ' to 09:01.
-            Dim frm As New frmTimeSheetEdit(Guid.Empty, If(dgErrors.ActiveRow.Cells("ContactID").Value Is Nothing, Guid.Empty, CType(dgErrors.ActiveRow.Cells("ContactID").Value, Guid)), errlogDateTime.AddMinutes(-1), errlogDateTime.AddMinutes(1))
+            Dim frm As New frmTimeSheetEdit(Guid.Empty, CType(dgErrors.ActiveRow.Cells("ContactID").Value, Guid), errlogDateTime.AddMinutes(-1), errlogDateTime.AddMinutes(1))
 
             Dim frmResult As System.Windows.Forms.DialogResult
 
