@@ -25,9 +25,6 @@ Public Class frmSummaryView
 
     Private Sub ResizeSplitContainer()
 
-        Dim screen_height As Integer = My.Computer.Screen.Bounds.Height
-        Dim screen_width As Integer = My.Computer.Screen.Bounds.Width
-        Dim intHeight As Integer = m_frmParent.Size.Height
         Dim intWidth As Integer = m_frmParent.Size.Width
 
         ' The menu panel width is taken from a quarter of the parent's width, e.g. a parent 800
@@ -176,7 +173,6 @@ Public Class frmSummaryView
         Dim errlogGUID As Guid = CType(dgErrors.ActiveRow.Cells("ErrorLogID").Value, Guid)
 
         Dim errlogDateTime As DateTime = CDate(dgErrors.ActiveRow.Cells("TransactionDateTime").Value)
-        Dim errlogDate As DateTime = CDate(dgErrors.ActiveRow.Cells("TransactionDateTime").Value)
 
         ' These strings must stay identical to the captions set in dgErrors_InitializeRow.
         If e.Cell.Value = "Edit" Then
