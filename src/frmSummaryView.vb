@@ -34,10 +34,7 @@ Public Class frmSummaryView
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name this handles this form's own Resize.
-    ''' </summary>
-    Private Sub frmParent_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
+    Private Sub frmSummaryView_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         ResizeSplitContainer()
     End Sub
 
